@@ -15,11 +15,7 @@ Public Class QuikSearchMainForm
 
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this runs on AboutVersion1.Click; the Handles clause, not the method name,
-    ''' does the binding.
-    ''' </summary>
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutVersion1.Click
+    Private Sub AboutVersion1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutVersion1.Click
 
     End Sub
 
