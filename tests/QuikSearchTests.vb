@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' One test a job: the built exe started as a user starts it, and the main form the application framework creates.
+''' The program's jobs: the built exe started as a user starts it, and the main form the application framework creates.
 ''' </summary>
 Public Class QuikSearchTests
 
